@@ -33,10 +33,10 @@ Public Class Felvitel
         End If
         Dim SQL As String = "INSERT INTO kerdesek (kor_id, kerdes, pont, jovalasz, rosszvalasz1, rosszvalasz2, rosszvalasz3) VALUES("
 
-        SQL += vetelkedo.con.getCsopId(kerdeskorCombo.Items(kerdeskorCombo.SelectedIndex))
+        SQL &= vetelkedo.con.getCsopId(kerdeskorCombo.Items(kerdeskorCombo.SelectedIndex))
         SQL += ", '" & MySqlHelper.EscapeString(kerdesText.Text) & "', "
         ' The point value goes in unquoted, so the item must be numeric.
-        SQL += pontszamCombo.Items(pontszamCombo.SelectedIndex)
+        SQL &= pontszamCombo.Items(pontszamCombo.SelectedIndex)
         SQL += ", '" & MySqlHelper.EscapeString(helyesText.Text) & "', '" & MySqlHelper.EscapeString(hibas1Text.Text)
         SQL += "', '" & MySqlHelper.EscapeString(hibas2Text.Text) & "', '" & MySqlHelper.EscapeString(hibas3Text.Text) & "');"
         If vetelkedo.con.beszur(SQL) Then

@@ -10,7 +10,7 @@ Public Class Score
     Dim kpontID As Integer = 0
     Dim plist As Panel
     Dim labelArray(,) As Label
-    Dim connInterface As Connection = New Connection()
+    Dim connInterface As Connection = vetelkedo.con
     Dim reader As MySqlDataReader
     Dim comm As MySqlCommand = New MySqlCommand
 
@@ -67,7 +67,7 @@ Public Class Score
             End If
             connInterface.conn.Close()
             connInterface.sql = "INSERT INTO user_score (id, lekerdezes_id, csop_id, pont_id, seged, valasz) VALUES (" _
-                        + Type.Missing + ", " + lid + ", " + kcsopID + ", " + kpontID + ", " + RND(1, 2147483647) + ", " + valasz + ");"
+                        & "NULL, " & lid & ", " & kcsopID & ", " & kpontID & ", " & RND(1, 2147483647) & ", " & valasz & ");"
             connInterface.conn.Open()
             comm.Connection = connInterface.conn
             comm.CommandText = connInterface.sql

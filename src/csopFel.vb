@@ -1,6 +1,6 @@
 Imports MySql.Data.MySqlClient
 Public Class csopFel
-    Public Shared connInterface As Connection = New Connection()
+    Public Shared connInterface As Connection = vetelkedo.con
     Private Function kerdeskorBeszur(nev As String) As Boolean
         Dim conn As MySqlConnection = connInterface.conn
         ' The name is passed as a parameter, so any quotes in it are stored as plain text.
@@ -33,5 +33,9 @@ Public Class csopFel
                 MessageBox.Show("Sikertelen adatbázis-bejegyzés.")
             End If
         End If
+    End Sub
+
+    Private Sub csopFel_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        vetelkedo.Show()
     End Sub
 End Class

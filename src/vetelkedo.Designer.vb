@@ -22,6 +22,7 @@ Partial Class vetelkedo
         Me.dbBn = New System.Windows.Forms.Button
         Me.kerdesekBn = New System.Windows.Forms.Button
         Me.jatekBn = New System.Windows.Forms.Button
+        Me.csopFelBn = New System.Windows.Forms.Button
         Me.SuspendLayout()
         '
         'dbBn
@@ -51,17 +52,27 @@ Partial Class vetelkedo
         Me.jatekBn.Text = "Játék Indítása"
         Me.jatekBn.UseVisualStyleBackColor = True
         '
+        'csopFelBn
+        '
+        Me.csopFelBn.Location = New System.Drawing.Point(56, 127)
+        Me.csopFelBn.Name = "csopFelBn"
+        Me.csopFelBn.Size = New System.Drawing.Size(115, 23)
+        Me.csopFelBn.TabIndex = 3
+        Me.csopFelBn.Text = "Kérdéskör felvitele"
+        Me.csopFelBn.UseVisualStyleBackColor = True
+        '
         'vetelkedo
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(228, 124)
+        Me.ClientSize = New System.Drawing.Size(228, 162)
+        Me.Controls.Add(Me.csopFelBn)
         Me.Controls.Add(Me.jatekBn)
         Me.Controls.Add(Me.kerdesekBn)
         Me.Controls.Add(Me.dbBn)
         Me.MaximizeBox = False
-        Me.MaximumSize = New System.Drawing.Size(236, 158)
-        Me.MinimumSize = New System.Drawing.Size(236, 158)
+        Me.MaximumSize = New System.Drawing.Size(236, 196)
+        Me.MinimumSize = New System.Drawing.Size(236, 196)
         Me.Name = "vetelkedo"
         Me.Text = "Vetélkedő"
         Me.ResumeLayout(False)
@@ -70,5 +81,6 @@ Partial Class vetelkedo
     Friend WithEvents dbBn As System.Windows.Forms.Button
     Friend WithEvents kerdesekBn As System.Windows.Forms.Button
     Friend WithEvents jatekBn As System.Windows.Forms.Button
+    Friend WithEvents csopFelBn As System.Windows.Forms.Button
 
 End Class
