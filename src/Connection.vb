@@ -56,23 +56,27 @@ Public Class Connection
     ''' <summary>
     ''' Fills the list with multiples of 100, up to one step above the highest stored point value
     ''' for the category. For example, a maximum of 300 gives 100, 200, 300 and 400. This method has
-    ''' no Try, so database errors reach the caller.
+    ''' no Catch, so database errors reach the caller.
     ''' </summary>
     Sub feltoltPont(ByRef mit As ComboBox, id As Integer)
         Dim max As Integer = 100
-        conn.Open()
-        comm.Connection = conn
-        comm.CommandText = "SELECT MAX(pont) AS max FROM kerdesek WHERE kor_id =" & id & ";"
-        reader = comm.ExecuteReader()
-        If (reader.Read()) Then
-            ' MAX returns NULL for a category with no questions, so the list then holds only 100.
-            If reader.IsDBNull(0) Then
-                max = 100
-            Else
-                max = reader("max") + 100
+        Try
+            conn.Open()
+            comm.Connection = conn
+            comm.CommandText = "SELECT MAX(pont) AS max FROM kerdesek WHERE kor_id =" & id & ";"
+            reader = comm.ExecuteReader()
+            If (reader.Read()) Then
+                ' MAX returns NULL for a category with no questions, so the list then holds only 100.
+                If reader.IsDBNull(0) Then
+                    max = 100
+                Else
+                    max = reader("max") + 100
+                End If
             End If
-        End If
-        conn.Close()
+            conn.Close()
+        Finally
+            conn.Dispose()
+        End Try
         For ic As Integer = 100 To max Step 100
             mit.Items.Add(ic)
         Next
