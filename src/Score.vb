@@ -52,8 +52,6 @@ Public Class Score
     End Sub
 
     Sub rakne()
-        Dim tX As Integer = ((plist.Width / kCsopCount) + 0.5)
-        Dim tY As Integer = ((plist.Height / kCsopPCount) + 0.5)
         Dim lid As Integer = 0
         Try
             connInterface.sql = "SELECT lekerdezes_id FROM user_score ORDER BY lekerdezes_id  DESC;"
@@ -67,7 +65,7 @@ Public Class Score
             End If
             connInterface.conn.Close()
             connInterface.sql = "INSERT INTO user_score (id, lekerdezes_id, csop_id, pont_id, seged, valasz) VALUES (" _
-                        & "NULL, " & lid & ", " & kcsopID & ", " & kpontID & ", " & RND(1, 2147483647) & ", " & valasz & ");"
+                        & "NULL, " & lid & ", " & kcsopID & ", " & kpontID & ", " & RND(1, Integer.MaxValue) & ", " & valasz & ");"
             connInterface.conn.Open()
             comm.Connection = connInterface.conn
             comm.CommandText = connInterface.sql
