@@ -22,7 +22,6 @@ Public Class Connection
                 conn.Open()
                 comm.Connection = conn
                 comm.CommandText = mit
-                Dim reader As MySqlDataReader
                 reader = comm.ExecuteReader()
                 conn.Close()
                 siker = True
