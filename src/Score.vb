@@ -10,7 +10,7 @@ Public Class Score
     Dim kpontID As Integer = 0
     Dim plist As Panel
     Dim labelArray(,) As Label
-    Dim connInterface As Connection = vetelkedo.con
+    Dim con As Connection = vetelkedo.con
     Dim reader As MySqlDataReader
     Dim comm As MySqlCommand = New MySqlCommand
 
@@ -54,26 +54,26 @@ Public Class Score
     Sub rakne()
         Dim lid As Integer = 0
         Try
-            connInterface.sql = "SELECT lekerdezes_id FROM user_score ORDER BY lekerdezes_id  DESC;"
-            connInterface.conn.Open()
-            comm.Connection = connInterface.conn
-            comm.CommandText = connInterface.sql
+            con.sql = "SELECT lekerdezes_id FROM user_score ORDER BY lekerdezes_id  DESC;"
+            con.conn.Open()
+            comm.Connection = con.conn
+            comm.CommandText = con.sql
             reader = comm.ExecuteReader()
             If reader.Read() Then
                 ' The new id is one more than the highest stored id, or 0 when the table is empty.
                 lid = reader("lekerdezes_id") + 1
             End If
-            connInterface.conn.Close()
-            connInterface.sql = "INSERT INTO user_score (id, lekerdezes_id, csop_id, pont_id, seged, valasz) VALUES (" _
+            con.conn.Close()
+            con.sql = "INSERT INTO user_score (id, lekerdezes_id, csop_id, pont_id, seged, valasz) VALUES (" _
                         & "NULL, " & lid & ", " & kcsopID & ", " & kpontID & ", " & RND(1, Integer.MaxValue) & ", " & valasz & ");"
-            connInterface.conn.Open()
-            comm.Connection = connInterface.conn
-            comm.CommandText = connInterface.sql
+            con.conn.Open()
+            comm.Connection = con.conn
+            comm.CommandText = con.sql
             reader = comm.ExecuteReader()
         Catch ex As MySqlException
             MessageBox.Show("Hiba " & ex.Message & ": " & comm.CommandText)
         Finally
-            connInterface.conn.Dispose()
+            con.conn.Dispose()
         End Try
         ' csid counts from 1 and kpid is a multiple of 100. For example, csid 2 with kpid 300
         ' marks cell (1, 2). This runs even when the database step failed.

@@ -1,8 +1,8 @@
 Imports MySql.Data.MySqlClient
 Public Class csopFel
-    Public Shared connInterface As Connection = vetelkedo.con
+    Public Shared con As Connection = vetelkedo.con
     Private Function kerdeskorBeszur(nev As String) As Boolean
-        Dim conn As MySqlConnection = connInterface.conn
+        Dim conn As MySqlConnection = con.conn
         ' The name is passed as a parameter, so any quotes in it are stored as plain text.
         Dim comm As MySqlCommand = New MySqlCommand("INSERT INTO kerdeskor (nev) VALUES (@nev);", conn)
         comm.Parameters.AddWithValue("@nev", nev)
