@@ -8,7 +8,7 @@ Public Class Score
     Dim kCsopPCount As Integer = 0
     Dim kcsopID As Integer = 0
     Dim kpontID As Integer = 0
-    Dim plist As Panel
+    Dim panel As Panel
     Dim labelArray(,) As Label
     Dim con As Connection = vetelkedo.con
     Dim reader As MySqlDataReader
@@ -17,18 +17,18 @@ Public Class Score
     ''' <summary>
     ''' x and y must be at least 1, because they divide the panel size.
     ''' </summary>
-    Sub start(x As Integer, y As Integer, lb As Panel)
+    Sub start(x As Integer, y As Integer, panel As Panel)
         kCsopCount = x
         kCsopPCount = y
-        plist = lb
+        Me.panel = panel
         rajzol()
     End Sub
 
     Sub rajzol()
         ' The tile size is rounded. For example, a width of 400 with 3 categories gives 133.33 +
         ' 0.5, which becomes 134.
-        Dim tX As Integer = ((plist.Width / kCsopCount) + 0.5)
-        Dim tY As Integer = ((plist.Height / kCsopPCount) + 0.5)
+        Dim tX As Integer = ((panel.Width / kCsopCount) + 0.5)
+        Dim tY As Integer = ((panel.Height / kCsopPCount) + 0.5)
         ReDim labelArray(kCsopCount - 1, kCsopPCount - 1)
         For ic As Integer = 0 To kCsopCount - 1
             For ic2 As Integer = 0 To kCsopPCount - 1
@@ -40,7 +40,7 @@ Public Class Score
                 newL.ForeColor = Color.White
                 newL.Text = "0"
                 labelArray(ic, ic2) = newL
-                plist.Controls.Add(newL)
+                panel.Controls.Add(newL)
             Next
         Next
     End Sub
